@@ -59,6 +59,13 @@ Public Class Form1
         End If
     End Sub
 
+    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ' The point where the left button went down is where Form1_MouseMove measures the drag from.
+        If (e.Button And MouseButtons.Left) = MouseButtons.Left Then
+            mousePoint = New Point(e.X, e.Y)
+        End If
+    End Sub
+
     Private Sub Form1_MouseMove(ByVal sender As Object, _
                                 ByVal e As System.Windows.Forms.MouseEventArgs) _
                                 Handles Me.MouseMove, PictureBox4.MouseMove
