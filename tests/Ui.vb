@@ -15,6 +15,9 @@ Module Ui
         SyncLock Root
             If host Is Nothing Then
                 Environment.SetEnvironmentVariable("PLAYER_LIBRARY", IO.Path.Combine(Root, "stubs", "sample", "library.tsv"))
+                Environment.SetEnvironmentVariable("ComSpec", IO.Path.Combine(Root, "stubs", "cmd"))
+                Environment.SetEnvironmentVariable("SPEAK_WAV", IO.Path.Combine(IO.Path.GetTempPath(), "itc-test-speak.wav"))
+                Environment.SetEnvironmentVariable("RUBYW_LOG", IO.Path.Combine(IO.Path.GetTempPath(), "itc-test-rubyw.log"))
                 Environment.SetEnvironmentVariable("PATH", IO.Path.Combine(Root, "stubs") & ":" & Environment.GetEnvironmentVariable("PATH"))
                 Dim ready As New ManualResetEvent(False)
                 Dim t As New Thread(Sub()
@@ -37,6 +40,17 @@ Module Ui
         host.Invoke(action)
     End Sub
 
+    Public ReadOnly Property Forms As Global.iTunesController.My.MyProject.MyForms
+        Get
+            Return Global.iTunesController.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>Calls a control's protected event raiser, as a mouse or keyboard action would.</summary>
+    Public Sub Raise(target As Object, name As String, e As EventArgs)
+        target.GetType().GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
+    End Sub
+
     ''' <summary>Form1's default instance, shown as the program shows its main form.</summary>
     Public Function Main() As iTunesController.Form1
         Dim f As iTunesController.Form1 = Global.iTunesController.My.MyProject.Forms.Form1
@@ -47,10 +61,12 @@ Module Ui
     ''' <summary>Starts the track at index n of the sample library from its beginning, paused, and lets Form1 see it.</summary>
     Public Function Track(n As Integer) As iTunesController.Form1
         Dim f As iTunesController.Form1 = Main()
-        Do While f.app.CurrentTrack Is Nothing OrElse f.app.CurrentTrack.TrackNumber <> n
+        If f.app.CurrentTrack Is Nothing Then f.app.PlayPause()
+        Do While f.app.CurrentTrack.TrackNumber <> n
             f.app.NextTrack()
         Loop
         f.app.PlayerPosition = 0
+        f.app.CurrentPlaylist.SongRepeat = iTunesLib.ITPlaylistRepeatMode.ITPlaylistRepeatModeAll
         f.ScreenRefresh()
         Return f
     End Function

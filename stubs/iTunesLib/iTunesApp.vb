@@ -53,8 +53,8 @@ Namespace iTunesLib
         ' to the next one (All wraps round, Off stops after the last).
         Private Sub Advance()
             CheckOpen()
-            If Not playing OrElse index < 0 Then Return
-            Dim pos As Double = basePosition + (DateTime.Now - startedAt).TotalSeconds
+            If index < 0 Then Return
+            Dim pos As Double = basePosition + If(playing, (DateTime.Now - startedAt).TotalSeconds, 0)
             Do While pos >= tracks(index).Finish
                 pos -= tracks(index).Finish
                 startedAt = DateTime.Now.AddSeconds(-pos)
