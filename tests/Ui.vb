@@ -61,7 +61,10 @@ Module Ui
     ''' <summary>Starts the track at index n of the sample library from its beginning, paused, and lets Form1 see it.</summary>
     Public Function Track(n As Integer) As iTunesController.Form1
         Dim f As iTunesController.Form1 = Main()
-        If f.app.CurrentTrack Is Nothing Then f.app.PlayPause()
+        If f.app.CurrentTrack Is Nothing Then
+            f.app.PlayPause()
+            f.app.PlayPause()
+        End If
         Do While f.app.CurrentTrack.TrackNumber <> n
             f.app.NextTrack()
         Loop
