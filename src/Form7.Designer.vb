@@ -219,13 +219,13 @@ Partial Class Form7
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.Panel1)
         Me.DataBindings.Add(New System.Windows.Forms.Binding("Location", My.MySettings.Default, "lyricwinloc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DataBindings.Add(New System.Windows.Forms.Binding("TopMost", My.MySettings.Default, "TopMost", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DataBindings.Add(New System.Windows.Forms.Binding("TopMost", My.MySettings.Default, "lyricswintm", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Location = My.MySettings.Default.lyricwinloc
         Me.MinimumSize = New System.Drawing.Size(467, 300)
         Me.Name = "Form7"
         Me.Text = "Lyrics"
-        Me.TopMost = My.MySettings.Default.TopMost
+        Me.TopMost = My.MySettings.Default.lyricswintm
         Me.Panel1.ResumeLayout(False)
         Me.Panel1.PerformLayout()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()

@@ -73,7 +73,7 @@ Public Class Form7
 
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked = True Then
-            ' TopMost is bound to the TopMost setting, so this also updates that setting.
+            ' The window's TopMost is bound to the lyricswintm setting, as the check box is, so it is kept.
             Me.TopMost = True
         Else
             Me.TopMost = False

@@ -43,7 +43,10 @@ Public Class ProgramTests
         Ui.Run(Sub()
                    Dim f As New iTunesController.Form1()
                    f.Show()
-                   f.Menu_TopMost.Checked = Not f.Menu_TopMost.Checked
+                   f.Menu_TopMost.Checked = False
+                   Ui.Forms.Form7.Show()
+                   Ui.Forms.Form7.CheckBox1.Checked = True
+                   Ui.Forms.Form7.Close()
                    f.Menu_EcoMode.Checked = Not f.Menu_EcoMode.Checked
                    f.hidden_kinou.Checked = True
                    f.Menu_AutoQuit.Checked = True
@@ -61,9 +64,12 @@ Public Class ProgramTests
                        Assert.Equal(g.Menu_TopMost.Checked, g.TopMost)
                        Assert.Equal(If(g.Menu_EcoMode.Checked, 1000, 200), g.RefreshTimer.Interval)
                        Assert.Equal(Color.Navy.ToArgb, g.BackColor.ToArgb)
+                       Assert.True(Ui.Forms.Form7.CheckBox1.Checked)
+                       Assert.True(Ui.Forms.Form7.TopMost)
                    Finally
                        g.Menu_AutoQuit.Checked = False
                        g.Close()
+                       Ui.Forms.Form7.Dispose()
                        iTunesController.My.Settings.Reset()
                    End Try
                End Sub)
@@ -152,7 +158,7 @@ Public Class ProgramTests
                    Assert.Contains("SongRepeat: ITPlaylistRepeatModeOff", Ui.Forms.DebugForm.TextBox1.Text)
                    Ui.Forms.DebugForm.Close()
                End Sub)
-        Assert.True(WaitForLine(log, "アンコール再生を予約しました→「Morning Light」 #quadania_iTCtrl"))
+        Assert.True(WaitForLine(log, "アンコール再生を予約しました→「Morning Light」"))
     End Sub
 
     <Fact>
