@@ -104,8 +104,20 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub TrayMenuShowsTheTrackAndResetsWindowPlaces()
+    Public Sub TrayIconBringsTheWindowForwardAndItsMenuResetsWindowPlaces()
+        Dim activated = False
         Ui.Run(Sub()
+                   Ui.Forms.Form7.Show()
+                   Ui.Forms.Form7.Activate()
+               End Sub)
+        Threading.Thread.Sleep(500)
+        Ui.Run(Sub()
+                   AddHandler Ui.Main().Activated, Sub() activated = True
+                   Ui.Raise(Ui.Main().NotifyIcon1, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
+               End Sub)
+        Threading.Thread.Sleep(500)
+        Ui.Run(Sub()
+                   Assert.True(activated)
                    Dim f = Ui.Track(1)
                    f.TrackChanged()
                    Assert.Equal("Aoi Sora - Morning Light", f.ToolStripMenuItem1.Text)
