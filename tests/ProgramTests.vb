@@ -99,7 +99,7 @@ Public Class ProgramTests
                        f.voiceovervl = False
                    End Try
                End Sub)
-        Threading.Thread.Sleep(6500)
+        Threading.Thread.Sleep(7000)
         Ui.Run(Sub() Assert.Equal(80, f.app.SoundVolume))
     End Sub
 

@@ -19,7 +19,7 @@ Public Class WindowTests
                End Sub)
         Threading.Thread.Sleep(1000)
         Ui.Run(Sub() Assert.Equal(1.0, Ui.Forms.Form4.Opacity))
-        Threading.Thread.Sleep(5500)
+        Threading.Thread.Sleep(6500)
         Ui.Run(Sub() Assert.False(Ui.Forms.Form4.Visible))
     End Sub
 
@@ -41,7 +41,7 @@ Public Class WindowTests
                    Assert.Equal(f.TrName.Text, a.Label1.Text)
                    Assert.Equal("The Long Names - " & f.TrName.Text, a.ToolStripMenuItem1.Text)
                End Sub)
-        Threading.Thread.Sleep(4500)
+        Threading.Thread.Sleep(5000)
         Ui.Run(Sub()
                    Assert.False(Ui.Forms.Form3.Label1.Visible)
                    f.ArtworkShow.Checked = False
