@@ -31,6 +31,8 @@ Public Class Form1
 
     Public Sub New()
         InitializeComponent()
+        ' Mono's NotifyIcon(IContainer) does not add itself to components; dispose it with the form.
+        components.Add(NotifyIcon1)
         AddHandler Me.MouseDown, AddressOf Form1_MouseDown
         AddHandler PictureBox4.MouseDown, AddressOf Form1_MouseDown
     End Sub

@@ -134,15 +134,18 @@ Public Class ProgramTests
                End Sub)
     End Sub
 
-    ''' <summary>The close button and the tray's quit item end the window; the player goes on.</summary>
+    ''' <summary>The close button and the tray's quit item end the window and release the tray icon; the player goes on.</summary>
     <Fact>
     Public Sub CloseButtonAndTrayQuitCloseTheWindow()
         Ui.Run(Sub()
                    For Each close As Action(Of iTunesController.Form1) In {Sub(w As iTunesController.Form1) w.CloseButton.PerformClick(), Sub(w As iTunesController.Form1) w.ToolStripMenuItem13.PerformClick()}
                        Dim f As New iTunesController.Form1()
+                       Dim trayReleased = False
+                       AddHandler f.NotifyIcon1.Disposed, Sub() trayReleased = True
                        f.Show()
                        close(f)
                        Assert.True(f.IsDisposed)
+                       Assert.True(trayReleased)
                        Assert.Equal(100, f.app.SoundVolume)
                    Next
                End Sub)
