@@ -54,7 +54,7 @@ Namespace iTunesLib
         Private Sub Advance()
             CheckOpen()
             If index < 0 Then Return
-            Dim pos As Double = basePosition + If(playing, (DateTime.Now - startedAt).TotalSeconds, 0)
+            Dim pos As Double = Elapsed
             Do While pos >= tracks(index).Finish
                 pos -= tracks(index).Finish
                 startedAt = DateTime.Now.AddSeconds(-pos)
@@ -73,6 +73,13 @@ Namespace iTunesLib
                 End Select
             Loop
         End Sub
+
+        ' Seconds into the current track, the clock running only while playing.
+        Private ReadOnly Property Elapsed As Double
+            Get
+                Return basePosition + If(playing, (DateTime.Now - startedAt).TotalSeconds, 0)
+            End Get
+        End Property
 
         Private Function NextIndex() As Integer
             If playlist.Shuffle AndAlso tracks.Count > 1 Then
@@ -95,7 +102,7 @@ Namespace iTunesLib
                 If tracks.Count = 0 Then Return
                 Jump(0)
             End If
-            If playing Then basePosition += (DateTime.Now - startedAt).TotalSeconds
+            basePosition = Elapsed
             startedAt = DateTime.Now
             playing = Not playing
         End Sub
@@ -142,7 +149,7 @@ Namespace iTunesLib
             Get
                 Advance()
                 If index < 0 Then Return 0
-                Return CInt(Math.Floor(basePosition + If(playing, (DateTime.Now - startedAt).TotalSeconds, 0)))
+                Return CInt(Math.Floor(Elapsed))
             End Get
             Set(value As Integer)
                 Advance()
