@@ -53,7 +53,7 @@ Module Ui
 
     ''' <summary>Form1's default instance, shown as the program shows its main form.</summary>
     Public Function Main() As iTunesController.Form1
-        Dim f As iTunesController.Form1 = Global.iTunesController.My.MyProject.Forms.Form1
+        Dim f As iTunesController.Form1 = Forms.Form1
         If Not f.Visible Then f.Show()
         Return f
     End Function
