@@ -439,11 +439,11 @@ Public Class Form1
             ' folder, which is overwritten on every track.
             iITArtwork = iITArtworkColl.Item(1)
             iITArtwork.SaveArtworkToFile(GetAppPath() & "tmp.jpg")
-            Dim fs As FileStream = New FileStream(GetAppPath() & "tmp.jpg", FileMode.Open, FileAccess.Read)
-            Form3.PictureBox1.Image = Image.FromStream(fs)
-            PictureBox4.Image = Image.FromStream(fs)
-            Form4.PictureBox1.Image = Image.FromStream(fs)
-            fs.Close()
+            Using fs As FileStream = New FileStream(GetAppPath() & "tmp.jpg", FileMode.Open, FileAccess.Read)
+                Form3.PictureBox1.Image = Image.FromStream(fs)
+                PictureBox4.Image = Form3.PictureBox1.Image
+                Form4.PictureBox1.Image = Form3.PictureBox1.Image
+            End Using
         Else
 
             Form3.PictureBox1.Image = My.Resources.noimg
@@ -477,9 +477,9 @@ Public Class Form1
                     Dim iITArtwork As iTunesLib.IITArtwork = Nothing
                     iITArtwork = iITArtworkColl.Item(1)
                     iITArtwork.SaveArtworkToFile(GetAppPath() & "tmp.jpg")
-                    Dim fs As FileStream = New FileStream(GetAppPath() & "tmp.jpg", FileMode.Open, FileAccess.Read)
-                    Form3.PictureBox1.Image = Image.FromStream(fs)
-                    fs.Close()
+                    Using fs As FileStream = New FileStream(GetAppPath() & "tmp.jpg", FileMode.Open, FileAccess.Read)
+                        Form3.PictureBox1.Image = Image.FromStream(fs)
+                    End Using
                 End If
             Else
                 Form3.Close()
