@@ -725,7 +725,7 @@ Public Class Form1
 
             Dim tmexe As String = "/T """ + SpeechText(app.CurrentTrack.sortartist) + "さんの、" + SpeechText(app.CurrentTrack.sortname) + "をさいせいちゅうです" + """"
             ' /cオプションで直後の文字列をコマンドとして実行
-            p.StartInfo.Arguments = "/s /c """ + rtexepath + " " + tmexe + """"
+            p.StartInfo.Arguments = "/s /c """"" + rtexepath + """ " + tmexe + """"
             ' コマンドラインの起動
             p.Start()
 

@@ -75,18 +75,21 @@ Public Class ProgramTests
                End Sub)
     End Sub
 
-    ''' <summary>The track is spoken through ComSpec; with voiceovervl the volume is halved for 6 s, never from a halved volume.</summary>
+    ''' <summary>The track is spoken through ComSpec, from a path with a space; with voiceovervl the volume is halved for 6 s, never from a halved volume.</summary>
     <Fact>
     Public Sub VoiceoverSpeaksTheTrackAndHalvesTheVolumeForSixSeconds()
         Dim f As iTunesController.Form1 = Nothing
-        Dim wav = Environment.GetEnvironmentVariable("SPEAK_WAV")
-        IO.File.Delete(wav)
         Ui.Run(Sub()
+                   Dim wav = Environment.GetEnvironmentVariable("SPEAK_WAV")
+                   IO.File.Delete(wav)
                    f = Ui.Track(1)
                    f.app.SoundVolume = 80
                    f.voiceoveren = True
                    f.voiceovervl = True
-                   f.rtexepath = IO.Path.Combine(Ui.Root, "stubs", "speak")
+                   ' The speech program sits in a folder whose name has a space, as under Program Files.
+                   f.rtexepath = IO.Path.Combine(IO.Path.GetTempPath(), "itc speech", "speak")
+                   IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(f.rtexepath))
+                   IO.File.Copy(IO.Path.Combine(Ui.Root, "stubs", "speak"), f.rtexepath, True)
                    Try
                        f.NextTr.PerformClick()
                        f.ScreenRefresh()
