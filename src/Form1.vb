@@ -402,7 +402,7 @@ Public Class Form1
         Form7.TextBox1.Text = app.CurrentTrack.Lyrics
 
         Dim sizeTr As Size = TextRenderer.MeasureText(TrName.Text, fnt)
-        Dim sizeAr As Size = TextRenderer.MeasureText(TrArtist.Text, fnt)
+        Dim sizeAr As Size = TextRenderer.MeasureText(TrArtist.Text & "　　/　" & TrAlbum.Text, fnt)
         ' Restarts scrolling for the new track. The second title copy starts one width plus 20 px
         ' to the right; for a 300 px title that is 320.
         scr = 0
@@ -822,7 +822,7 @@ Public Class Form1
             scr3 = scr3 - scrspd
         End If
 
-        Dim size2 As Size = TextRenderer.MeasureText(TrArtist.Text & " - " & TrAlbum.Text, fnt)
+        Dim size2 As Size = TextRenderer.MeasureText(TrArtist.Text & "　　/　" & TrAlbum.Text, fnt)
         If size2.Width < 220 Then
 
             lcd.DrawString(TrArtist.Text & "　　/　" & TrAlbum.Text, fnt, brush1, 0, 13)
@@ -850,6 +850,7 @@ Public Class Form1
             End If
             scr4 = scr4 - scrspd
         End If
+        brush1.Dispose()
         PictureBox5.Image = canvaslcd
         Return 0
     End Function
