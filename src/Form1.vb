@@ -47,7 +47,7 @@ Public Class Form1
         Return path
     End Function
     Private Sub Form1_Activated(sender As Object, e As EventArgs) Handles Me.Activated
-        ' The form is fully opaque while active and half-transparent after losing focus, but only
+        ' The form is fully opaque while active and half-transparent while inactive, but only
         ' when Menu_Opacity is on.
         If Menu_Opacity.Checked Then
             Me.Opacity = 1
@@ -55,7 +55,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Form1_LostFocus(sender As Object, e As EventArgs) Handles Me.LostFocus
+    Private Sub Form1_Deactivate(sender As Object, e As EventArgs) Handles Me.Deactivate
         If Menu_Opacity.Checked Then
             Me.Opacity = 0.5
         End If

@@ -29,7 +29,7 @@ Public Class ProgramTests
                    f.Menu_EcoMode.PerformClick()
                    Assert.Equal(If(f.Menu_EcoMode.Checked, 1000, 200), f.RefreshTimer.Interval)
                    f.Menu_Opacity.Checked = True
-                   Ui.Raise(f, "OnLostFocus", EventArgs.Empty)
+                   Ui.Raise(f, "OnDeactivate", EventArgs.Empty)
                    Assert.Equal(0.5, f.Opacity)
                    Ui.Raise(f, "OnActivated", EventArgs.Empty)
                    Assert.Equal(1.0, f.Opacity)
