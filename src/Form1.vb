@@ -497,7 +497,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Repeat.Click
+    Private Sub Repeat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Repeat.Click
         ' Any manual repeat change cancels a pending encore, so encres is never restored over the
         ' user's choice.
         encore = False
@@ -517,7 +517,7 @@ Public Class Form1
         End Select
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles encorebt.Click
+    Private Sub encorebt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles encorebt.Click
         encoreenb()
 
     End Sub
@@ -856,7 +856,7 @@ Public Class Form1
     End Function
 
 
-    Private Sub tweet_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tweet.Click
+    Private Sub tweet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tweet.Click
         If (Control.ModifierKeys And Keys.Shift) = Keys.Shift Then
             ' Shift + click opens the developer menu at the centre of the button instead of
             ' tweeting.
