@@ -723,7 +723,7 @@ Public Class Form1
 
             p.StartInfo.CreateNoWindow = True
 
-            Dim tmexe As String = "/T """ + SpeechText(app.CurrentTrack.sortartist) + "さんの、" + SpeechText(app.CurrentTrack.sortname) + "をさいせいちゅうです" + """"
+            Dim tmexe As String = "/T """ + SpeechText(app.CurrentTrack.SortArtist) + "さんの、" + SpeechText(app.CurrentTrack.SortName) + "をさいせいちゅうです" + """"
             ' /cオプションで直後の文字列をコマンドとして実行
             p.StartInfo.Arguments = "/s /c """"" + rtexepath + """ " + tmexe + """"
             ' コマンドラインの起動
