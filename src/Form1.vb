@@ -787,7 +787,7 @@ Public Class Form1
         ' 指定された色で文字描く
 
         Dim size As Size = TextRenderer.MeasureText(TrName.Text, fnt)
-        Dim brush1 As New SolidBrush(Color.FromArgb(Me.ForeColor.ToArgb))
+        Dim brush1 As New SolidBrush(Me.ForeColor)
         If size.Width < 220 Then
 
             lcd.DrawString(TrName.Text, fnt, brush1, 0, 0)
