@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports iTunesLib
 
-' Jobs 12, 13 and 16 to 19 of JOBS.md, and the rules that the display rests on.
+' The settings menu and its restart, voiceover, the tray icon, closing, the developer menu and dragging, and the rules that the display rests on.
 Public Class ProgramTests
 
     Private Shared Sub ApplicationExit(f As iTunesController.Form1)

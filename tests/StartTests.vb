@@ -1,6 +1,6 @@
 Imports iTunesLib
 
-' Jobs 1 to 8 of JOBS.md: the main window and its transport.
+' The main window and its transport.
 Public Class StartTests
 
     Private Shared Function Strip(f As iTunesController.Form1) As Bitmap

@@ -1,4 +1,4 @@
-' Jobs 9 to 11 and 13 to 15 of JOBS.md: the windows that Form1 opens.
+' The windows that Form1 opens.
 Public Class WindowTests
 
     <Fact>
